@@ -72,7 +72,7 @@ Public Class Form1
         wRtn = UniDAQ.Ixud_SetCounter(wBoardNo, CUShort(wCounter), CUShort(wMode), CUInt(Ncount2))
 
         ' Reports the rate the rounded counts actually give: 80000 / 80 = 1000 Hz, 8 / 80 = 10%.
-        Me.Text = "PWM Enable [" & fOsc / Ncount1 & " Hz," & (CSng(Ncount2) / CSng(Ncount1)) * 100.0 & " %]"
+        Me.Text = "PWM Enable [" & fOsc / Ncount1 & " Hz," & (CSng(Ncount2) / CSng(Ncount1)) * 100.0F & " %]"
 
     End Sub
 

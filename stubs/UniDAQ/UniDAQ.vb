@@ -109,8 +109,9 @@ Public Module UniDAQ
     ' A count of 0 starts a continuous scan, which calls the event callback each time its
     ' parameter's number of samples is due.
     Public Function Ixud_StartAIScan(ByVal wBoardNo As UShort, ByVal wChannels As UShort, ByVal wChannelList() As UShort, ByVal wConfigList() As UShort, ByVal fSampleRate As Single, ByVal dwDataCount As UInteger) As UShort
-        If fSampleRate <= 0 Then Return ERR_BAD_SAMPLE_RATE
         Dim b As Board = sBoards(wBoardNo)
+        b.fSampleRate = 0
+        If fSampleRate <= 0 Then Return ERR_BAD_SAMPLE_RATE
         b.wChannelList = New UShort(wChannels - 1) {}
         Array.Copy(wChannelList, b.wChannelList, wChannels)
         b.fSampleRate = fSampleRate
@@ -132,6 +133,8 @@ Public Module UniDAQ
 
     Public Function Ixud_GetAIBuffer(ByVal wBoardNo As UShort, ByVal dwDataCount As UInteger, ByVal fValueArray() As Single) As UShort
         Dim b As Board = sBoards(wBoardNo)
+        ' A scan that was refused took no samples.
+        If b.fSampleRate = 0 Then Return 0
         Dim wChannels As UShort = b.wChannelList.Length
         FillAI(b.wChannelList, wChannels, b.fSampleRate, b.dwNextScan, dwDataCount, fValueArray)
         b.dwNextScan += dwDataCount \ wChannels
@@ -173,6 +176,7 @@ Public Module UniDAQ
     '--- Digital input and output -------------------------------------------
 
     Public Function Ixud_StartDI(ByVal wBoardNo As UShort, ByVal wPortNo As UShort, ByVal wConfigCode As UShort, ByVal fSampleRate As Single, ByVal dwDataCount As UInteger) As UShort
+        sBoards(wBoardNo).fDISampleRate = 0
         If fSampleRate <= 0 Then Return ERR_BAD_SAMPLE_RATE
         sBoards(wBoardNo).fDISampleRate = fSampleRate
         Return 0
@@ -180,8 +184,10 @@ Public Module UniDAQ
 
     ' Sample k holds the port number in its top byte and the counter at time k / rate below it.
     Public Function Ixud_GetDIBufferH(ByVal wBoardNo As UShort, ByVal wPortNo As UShort, ByVal dwDataCount As UInteger, ByVal dwDIBuffer() As UInteger) As UShort
+        ' A capture that was refused took no samples.
+        If sBoards(wBoardNo).fDISampleRate = 0 Then Return 0
         For k As Integer = 0 To CInt(dwDataCount) - 1
-            dwDIBuffer(k) = (CUInt(wPortNo) << 24) Or (CUInt(Math.Floor(k * DI_CLOCK / sBoards(wBoardNo).fDISampleRate)) And &HFFFFFFUI)
+            dwDIBuffer(k) = (CUInt(wPortNo) << 24) Or CUInt(CULng(Math.Floor(k * DI_CLOCK / sBoards(wBoardNo).fDISampleRate)) And &HFFFFFFUL)
         Next
         Return 0
     End Function

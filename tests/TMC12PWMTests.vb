@@ -1,0 +1,34 @@
+Public Class TMC12PWMTests
+    <Fact>
+    Public Sub PickingABoard_SetsTheTitle()
+        Using f As TMC12PWM.Form1 = Open(Of TMC12PWM.Form1)()
+            Dim boards As ComboBox = Ctl(Of ComboBox)(f, "cbxBoardNo")
+            Assert.Equal(2, boards.Items.Count)
+            boards.SelectedIndex = 1
+            Assert.Equal(" 1: DIO-CT Digital I/O Counter PWM Output Sample Program", f.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StartPWM_SetsBothCountersFromFrequencyAndDuty()
+        Using f As TMC12PWM.Form1 = Open(Of TMC12PWM.Form1)()
+            Ctl(Of ComboBox)(f, "cbxBoardNo").SelectedIndex = 0
+            Assert.Equal("Board 0 counter 0 mode 3 count 80" & vbLf & "Board 0 counter 1 mode 1 count 8" & vbLf, Printed(Sub() Click(f, "btnActive")))
+            Assert.Equal("PWM Enable [1000 Hz,10 %]", f.Text)
+            ' 80000 / 3000 Hz rounds to 27 counts and 27 * 25 % to 7, so the title tells the rate they give.
+            Ctl(Of TextBox)(f, "tbxFrequency").Text = "3000"
+            Ctl(Of TextBox)(f, "tbxDuty").Text = "25"
+            Assert.Equal("Board 0 counter 0 mode 3 count 27" & vbLf & "Board 0 counter 1 mode 1 count 7" & vbLf, Printed(Sub() Click(f, "btnActive")))
+            Assert.Equal("PWM Enable [2962.963 Hz,25.92593 %]", f.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StopPWM_DisablesBothCounters()
+        Using f As TMC12PWM.Form1 = Open(Of TMC12PWM.Form1)()
+            Ctl(Of ComboBox)(f, "cbxBoardNo").SelectedIndex = 1
+            Assert.Equal("Board 1 counter 0 disabled" & vbLf & "Board 1 counter 1 disabled" & vbLf, Printed(Sub() Click(f, "btnExit")))
+            Assert.Equal("PWM Disable", f.Text)
+        End Using
+    End Sub
+End Class
