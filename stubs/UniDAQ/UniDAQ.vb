@@ -149,7 +149,6 @@ Public Module UniDAQ
     End Function
 
     Public Function Ixud_PollingAIScan(ByVal wBoardNo As UShort, ByVal wChannels As UShort, ByVal wChannelList() As UShort, ByVal wConfigList() As UShort, ByVal dwDataCount As UInteger, ByVal fValueArray() As Single) As UShort
-        If sBoards(wBoardNo).sCardInfo.wAIChannels = 0 Then Return ERR_NO_AI_CHANNEL
         FillAI(wChannelList, wChannels, POLLING_RATE, 0, dwDataCount * wChannels, fValueArray)
         Return 0
     End Function
