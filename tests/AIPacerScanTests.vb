@@ -52,6 +52,11 @@ Public Class AIPacerScanTests
     End Sub
 
     <Fact>
+    Public Sub ClosingTheWindowDuringAScan_EndsTheScan()
+        Assert.True(ScanEndsOnClose(Open(Of AIPacerScan.Form1)()))
+    End Sub
+
+    <Fact>
     Public Sub Exit_ClosesTheWindow()
         Dim f As AIPacerScan.Form1 = Open(Of AIPacerScan.Form1)()
         Click(f, "btnExit")

@@ -29,6 +29,37 @@ Module FormDriver
                                  End Sub))
     End Sub
 
+    ''' <summary>
+    ''' Clicks btnActive, and closes the window by its title bar at the first DoEvents of the scan
+    ''' that this starts. True if the scan then ended and the window is gone; a scan still running
+    ''' after 2 s is ended by force, so that the test fails rather than hangs.
+    ''' </summary>
+    Function ScanEndsOnClose(ByVal f As Form) As Boolean
+        Dim active As Button = Ctl(Of Button)(f, "btnActive")
+        Dim leftRunning As Boolean = False
+        Dim watchdog As New Timer With {.Interval = 2000}
+        AddHandler watchdog.Tick, Sub()
+                                      watchdog.Stop()
+                                      leftRunning = True
+                                      active.Text = "&ACTIVE"
+                                  End Sub
+        watchdog.Start()
+        f.BeginInvoke(New Action(AddressOf f.Close))
+        active.PerformClick()
+        watchdog.Dispose()
+        Return Not leftRunning AndAlso f.IsDisposed
+    End Function
+
+    ''' <summary>Opens the form as Open does, with the board stand-in reporting no board.</summary>
+    Function OpenWithNoBoard(Of T As {Form, New})() As T
+        Environment.SetEnvironmentVariable("UNIDAQ_BOARDS", "0")
+        Try
+            Return Open(Of T)()
+        Finally
+            Environment.SetEnvironmentVariable("UNIDAQ_BOARDS", Nothing)
+        End Try
+    End Function
+
     ''' <summary>Runs action, closing each message box that it shows; returns their texts.</summary>
     Function Messages(ByVal action As Action) As List(Of String)
         Dim texts As New List(Of String)

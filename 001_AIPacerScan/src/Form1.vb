@@ -25,6 +25,11 @@ Public Class Form1
             MsgBox("Driver Initial Error!!Error Code:" & Str(wRtn))
             End
         End If
+        ' With no board there is nothing to list or scan.
+        If wTotalBoards = 0 Then
+            btnActive.Enabled = False
+            Exit Sub
+        End If
 
         ' Boards are added in order, so a list position equals its board number, which the
         ' selection handler relies on.
@@ -65,9 +70,14 @@ Public Class Form1
         Me.Text = cbxSelBoard.Text & " Analog Input Pacer Scan Demo"
     End Sub
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        ' Only reachable when idle, because Exit is disabled during a scan.
-        UniDAQ.Ixud_DriverClose()
+        ' Only reachable when idle, because Exit is disabled during a scan. Form1_FormClosed closes
+        ' the driver.
         Me.Close()
+    End Sub
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Closing the window during a scan stops it as STOP does; the driver is closed either way.
+        If btnActive.Text <> "&ACTIVE" Then btnActive_Click(sender, e)
+        UniDAQ.Ixud_DriverClose()
     End Sub
     Private Sub btnActive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActive.Click
         Dim g As Graphics
@@ -105,22 +115,25 @@ Public Class Form1
                 wRtn = UniDAQ.Ixud_StartAIScan(wBoardNo, wChannels, wChannelList, wConfigList, CSng(tbxSRate.Text), dwDataNum)
                 If wRtn <> 0 Then
                     MsgBox("Start AI Error!!Error Code:" & wRtn.ToString)
-                    ' This sets the text to "&ACTIVE", so the loop ends after this pass.
+                    ' This sets the text to "&ACTIVE", so the loop ends without reading a scan that
+                    ' never started.
                     btnActive_Click(sender, e)
+                    Continue While
                 End If
 
                 'To get all AI data
                 wRtn = UniDAQ.Ixud_GetAIBuffer(wBoardNo, dwDataNum * wChannels, fBuf)
                 If wRtn <> 0 Then
                     MsgBox("Get AI Buffer Error!!Error Code:" & wRtn.ToString)
-                    btnActive_Click(sender, e)
+                    ' Only a running scan is stopped, so a second error in the pass starts none.
+                    If btnActive.Text <> "&ACTIVE" Then btnActive_Click(sender, e)
                 End If
 
                 'Stop Subsystem
                 wRtn = UniDAQ.Ixud_StopAI(wBoardNo)
                 If wRtn <> 0 Then
                     MsgBox("Stop AI Error!!Error Code:" & wRtn.ToString)
-                    btnActive_Click(sender, e)
+                    If btnActive.Text <> "&ACTIVE" Then btnActive_Click(sender, e)
                 End If
 
                 'Plot Data

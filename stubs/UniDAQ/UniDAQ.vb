@@ -3,6 +3,8 @@
 '   board 0, a multi-function board: 8 AI channels, 2 AO channels, two 32-bit DIO ports, one DI
 '            and one DO port, counters and 256 bytes of memory;
 '   board 1, a DIO and counter board: four 8-bit DIO ports, counters, no AI, no AO, no memory.
+' Where the environment variable UNIDAQ_BOARDS is set, only that many of them are installed, so
+' that a start with no board can be tried (UNIDAQ_BOARDS=0).
 ' Every function returns 0 for success or one of the error codes below. Each call that drives an
 ' output prints one line to standard output, so that a person sees what the board received.
 Public Module UniDAQ
@@ -71,6 +73,8 @@ Public Module UniDAQ
 
     Public Function Ixud_DriverInit(ByRef wTotalBoards As UShort) As UShort
         sBoards = New Board() {NewBoard("MF-8AI2AO Multi-function", 8, 2, 2, 32, 1, 1, 256), NewBoard("DIO-CT Digital I/O Counter", 0, 0, 4, 8, 0, 0, 0)}
+        Dim sInstalled As String = Environment.GetEnvironmentVariable("UNIDAQ_BOARDS")
+        If sInstalled IsNot Nothing Then ReDim Preserve sBoards(CInt(sInstalled) - 1)
         wTotalBoards = sBoards.Length
         Return 0
     End Function
