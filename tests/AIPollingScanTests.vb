@@ -10,6 +10,10 @@ Public Class AIPollingScanTests
             Assert.Equal("10", Ctl(Of TextBox)(f, "tbxYup").Text)
             Assert.Equal("-10", Ctl(Of TextBox)(f, "tbxYdown").Text)
         End Using
+        Using f As AIPollingScan.Form1 = OpenWithNoBoard(Of AIPollingScan.Form1)()
+            Assert.Equal(0, Ctl(Of ComboBox)(f, "cbxSelBoard").Items.Count)
+            Assert.False(Ctl(Of Button)(f, "btnActive").Enabled)
+        End Using
     End Sub
 
     <Fact>
@@ -27,6 +31,13 @@ Public Class AIPollingScanTests
             Dim buf() As Single = Field(Of Single())(f, "fBuf")
             Assert.NotEqual(0, buf(50 * 6 - 1))
             Assert.Equal(0, buf(50 * 6 + 6 * 10))
+            ' Counts that fBuf can't hold, or that make no line, are kept to 1666 and 2 scans.
+            For Each row As String() In {New String() {"5000", " 1666"}, New String() {"0", " 2"}}
+                Ctl(Of TextBox)(f, "tbxDataNum").Text = row(0)
+                ClickLater(f, "btnActive")
+                Click(f, "btnActive")
+                Assert.Equal(row(1), Ctl(Of Label)(f, "lDataNo").Text)
+            Next
         End Using
     End Sub
 
@@ -41,6 +52,11 @@ Public Class AIPollingScanTests
             Dim buf() As Single = Field(Of Single())(f, "fBuf")
             Assert.Equal(6, Enumerable.Range(1794, 6).Select(Function(i) buf(i)).Distinct().Count())
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheWindowDuringAScan_EndsTheScan()
+        Assert.True(ScanEndsOnClose(Open(Of AIPollingScan.Form1)()))
     End Sub
 
     <Fact>

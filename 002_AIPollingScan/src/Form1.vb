@@ -9,7 +9,8 @@ Public Class Form1
     Private dwDataNum As Long = 300
     Private wChannels As UShort = 6
     ''' <summary>
-    ''' dwDataNum * wChannels must not exceed 10000 values, for example 300 * 6 = 1800.
+    ''' TextBox2_TextChanged keeps dwDataNum * wChannels within these 10000 values, for example 300 *
+    ''' 6 = 1800.
     ''' </summary>
     Dim fBuf(9999) As Single
     Dim wChannelList(wChannels) As UShort
@@ -20,7 +21,7 @@ Public Class Form1
 
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim i As UShort   'for loop
+        Dim i As Integer   'for loop
         wRtn = UniDAQ.Ixud_DriverInit(wTotalBoards)
         If wRtn Then
             MsgBox("Driver Initial Error!!Error Code:" & Str(wRtn))
@@ -36,6 +37,11 @@ Public Class Form1
         Next
         Clabel = ControlArrayUtils.getControlArray(groupBox1, "Clabel", "")
         cbxChannel = ControlArrayUtils.getControlArray(groupBox1, "cbxChannel", "")
+        ' With no board there is nothing to scan.
+        If wTotalBoards = 0 Then
+            btnActive.Enabled = False
+            Exit Sub
+        End If
         ' Setting the index raises cbxSelBoard_SelectedIndexChanged, which uses the control
         ' arrays, so both arrays must be built before this line.
         cbxSelBoard.SelectedIndex = 0
@@ -56,8 +62,9 @@ Public Class Form1
                 Next
             Next i
             For j = 1 To 6
-                ' Presetting channel j to index j - 1 needs at least six reported channels.
-                cbxChannel(j).SelectedIndex = j - 1
+                ' Channel j is preset to index j - 1, starting again from 0 on a board with fewer
+                ' than six channels.
+                cbxChannel(j).SelectedIndex = (j - 1) Mod sCardInfo(wBoardNo).wAIChannels
             Next
             cbxCardType.SelectedIndex = 0
             ' Raises its handler, which sets the Y limits to ±10.
@@ -69,8 +76,14 @@ Public Class Form1
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        UniDAQ.Ixud_DriverClose()
+        ' Form1_FormClosed closes the driver.
         Me.Close()
+    End Sub
+
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Closing the window during a scan stops it as STOP does; the driver is closed either way.
+        If btnActive.Text <> "&ACTIVE" Then Call btnActive_Click(sender, e)
+        UniDAQ.Ixud_DriverClose()
     End Sub
 
     Private Sub btnActive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActive.Click
@@ -240,7 +253,8 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbxDataNum.TextChanged
-        dwDataNum = Val(tbxDataNum.Text)
+        ' At least 2 scans, so that each curve is a line, and at most the 1666 that fBuf holds.
+        dwDataNum = Math.Max(2, Math.Min(Val(tbxDataNum.Text), fBuf.Length \ wChannels))
     End Sub
 
     Private Sub tbxScanNum_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbxScanNum.SelectedIndexChanged
