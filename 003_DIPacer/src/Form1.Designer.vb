@@ -78,7 +78,7 @@ Partial Class Form1
         Me.tbxSRate.Name = "tbxSRate"
         Me.tbxSRate.Size = New System.Drawing.Size(61, 26)
         Me.tbxSRate.TabIndex = 319
-        Me.tbxSRate.Text = "10000"
+        Me.tbxSRate.Text = "10"
         '
         'label5
         '

@@ -21,6 +21,11 @@ Public Class Form1
             MsgBox("Driver Initial Error!!Error Code:" + Str(wRtn))
             End
         End If
+        ' With no board there is nothing to list or capture.
+        If wTotalBoards = 0 Then
+            btnActive.Enabled = False
+            Exit Sub
+        End If
         'Get Card information
         For i As UInt16 = 0 To wTotalBoards - 1
             wRtn = UniDAQ.Ixud_GetCardInfo(i, sDevInfo(i), sCardInfo(i), sModelName)
@@ -52,9 +57,15 @@ Public Class Form1
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
 
-        UniDAQ.Ixud_DriverClose()
+        ' Form1_FormClosed closes the driver.
         Me.Close()
 
+    End Sub
+
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Closing the window during a capture stops it as STOP does; the driver is closed either way.
+        If btnActive.Text <> "&ACTIVE" Then btnActive_Click(sender, e)
+        UniDAQ.Ixud_DriverClose()
     End Sub
 
     Private Sub btnActive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActive.Click
@@ -74,22 +85,24 @@ Public Class Form1
                 If wRtn <> 0 Then
                     MsgBox("Start AI Error!!Error Code:" + wRtn.ToString)
                     ' The button reads "&STOP" here, so this call takes the Else branch and the
-                    ' loop ends after the current pass.
+                    ' loop ends without reading a capture that never started.
                     btnActive_Click(sender, e)
+                    Continue While
                 End If
                 wRtn = UniDAQ.Ixud_GetDIBufferH(wBoardNo, cbxPort.SelectedIndex, 32, dwDIBuf)
                 If wRtn <> 0 Then
                     MsgBox("Get DI Buffer Error!!Error Code:" + wRtn.ToString)
-                    btnActive_Click(sender, e)
+                    ' Only a running capture is stopped, so a second error in the pass starts none.
+                    If btnActive.Text <> "&ACTIVE" Then btnActive_Click(sender, e)
                 End If
                 wRtn = UniDAQ.Ixud_StopDI(wBoardNo, cbxPort.SelectedIndex)
                 If wRtn <> 0 Then
                     MsgBox("Stop DI Error!!Error Code:" + wRtn.ToString)
-                    btnActive_Click(sender, e)
+                    If btnActive.Text <> "&ACTIVE" Then btnActive_Click(sender, e)
                 End If
 
-                ' 512 / 8 - 1 = 63, so the whole 512-entry buffer is shown as 64 lines of 8.
-                For dwLoop = 0 To CUShort(MAX_DATA_NUM / dwItemsPerLine - 1)
+                ' 32 / 8 - 1 = 3, so the 32 samples read are shown as 4 lines of 8.
+                For dwLoop = 0 To CUShort(32 / dwItemsPerLine - 1)
                     'display data
                     With lstDIData.Items
 
