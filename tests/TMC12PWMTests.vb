@@ -7,6 +7,10 @@ Public Class TMC12PWMTests
             boards.SelectedIndex = 1
             Assert.Equal(" 1: DIO-CT Digital I/O Counter PWM Output Sample Program", f.Text)
         End Using
+        Using f As TMC12PWM.Form1 = OpenWithNoBoard(Of TMC12PWM.Form1)()
+            Assert.Equal(0, Ctl(Of ComboBox)(f, "cbxBoardNo").Items.Count)
+            Assert.False(Ctl(Of Button)(f, "btnActive").Enabled)
+        End Using
     End Sub
 
     <Fact>
@@ -20,6 +24,24 @@ Public Class TMC12PWMTests
             Ctl(Of TextBox)(f, "tbxDuty").Text = "25"
             Assert.Equal("Board 0 counter 0 mode 3 count 27" & vbLf & "Board 0 counter 1 mode 1 count 7" & vbLf, Printed(Sub() Click(f, "btnActive")))
             Assert.Equal("PWM Enable [2962.963 Hz,25.92593 %]", f.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StartPWM_WithNoBoardOrABadFrequency_SaysSoAndSetsNoCounter()
+        Using f As TMC12PWM.Form1 = Open(Of TMC12PWM.Form1)()
+            Dim shown As New List(Of String)
+            Dim frequency As TextBox = Ctl(Of TextBox)(f, "tbxFrequency")
+            Assert.Equal("", Printed(Sub()
+                                         shown.AddRange(Messages(Sub() Click(f, "btnActive")))
+                                         Ctl(Of ComboBox)(f, "cbxBoardNo").SelectedIndex = 0
+                                         For Each text As String In {"", "0"}
+                                             frequency.Text = text
+                                             shown.AddRange(Messages(Sub() Click(f, "btnActive")))
+                                         Next
+                                     End Sub))
+            Assert.Equal({"Please Selected a Board!!!", "Frequency or Duty Error!!", "Frequency or Duty Error!!"}, shown)
+            Assert.Equal(" 0: MF-8AI2AO Multi-function PWM Output Sample Program", f.Text)
         End Using
     End Sub
 
