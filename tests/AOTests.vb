@@ -6,6 +6,11 @@ Public Class AOTests
             Assert.Equal(New Object() {"Channel  0", "Channel  1"}, Ctl(Of ComboBox)(f, "cbxAOCh").Items.Cast(Of Object)().ToArray())
             Assert.Equal(" 0 MF-8AI2AO Multi-function Analog Output Demo", f.Text)
         End Using
+        Using f As AO.frm_AO = OpenWithNoBoard(Of AO.frm_AO)()
+            Assert.Equal(0, Ctl(Of ComboBox)(f, "cbxBoardNo").Items.Count)
+            Assert.False(Ctl(Of Button)(f, "cmdActive").Enabled)
+            Assert.False(Ctl(Of Button)(f, "OutputHex").Enabled)
+        End Using
     End Sub
 
     <Fact>
@@ -13,6 +18,11 @@ Public Class AOTests
         Using f As AO.frm_AO = Open(Of AO.frm_AO)()
             Assert.Equal({"None AO Channel"}, Messages(Sub() Ctl(Of ComboBox)(f, "cbxBoardNo").SelectedIndex = 1))
             Assert.Equal(0, Ctl(Of ComboBox)(f, "cbxAOCh").Items.Count)
+            Assert.False(Ctl(Of Button)(f, "OutputHex").Enabled)
+            ' The driver stays open: back on board 0 the output works.
+            Ctl(Of ComboBox)(f, "cbxBoardNo").SelectedIndex = 0
+            Ctl(Of TextBox)(f, "tbxAOValH").Text = "800"
+            Assert.Equal("Board 0 AO channel 0 = code 0x800" & vbLf, Printed(Sub() Click(f, "OutputHex")))
         End Using
     End Sub
 
@@ -23,6 +33,10 @@ Public Class AOTests
             Ctl(Of ComboBox)(f, "cbxAOCh").SelectedIndex = 1
             Ctl(Of TextBox)(f, "tbxAOVal").Text = "12.5"
             Assert.Equal("Board 0 AO channel 1 = 12.5 mA" & vbLf, Printed(Sub() Click(f, "cmdActive")))
+            For Each text As String In {"", "mA"}
+                Ctl(Of TextBox)(f, "tbxAOVal").Text = text
+                Assert.Equal({"Please Input a Number!!!"}, Messages(Sub() Assert.Equal("", Printed(Sub() Click(f, "cmdActive")))))
+            Next
         End Using
     End Sub
 
@@ -31,6 +45,10 @@ Public Class AOTests
         Using f As AO.frm_AO = Open(Of AO.frm_AO)()
             Ctl(Of TextBox)(f, "tbxAOValH").Text = "FFF"
             Assert.Equal("Board 0 AO channel 0 = code 0xFFF" & vbLf, Printed(Sub() Click(f, "OutputHex")))
+            For Each text As String In {"", "XYZ"}
+                Ctl(Of TextBox)(f, "tbxAOValH").Text = text
+                Assert.Equal({"Please Input a Hex Number!!!"}, Messages(Sub() Assert.Equal("", Printed(Sub() Click(f, "OutputHex")))))
+            Next
         End Using
     End Sub
 

@@ -27,12 +27,18 @@ Public Class frm_AO
             Me.Text = cbxBoardNo.Text + " Analog Output Demo"
         Else
             MsgBox("None AO Channel")
-            UniDAQ.Ixud_DriverClose()
         End If
+        ' The outputs need a channel; the driver stays open, so that another board can be picked.
+        cmdActive.Enabled = cbxAOCh.Items.Count > 0
+        OutputHex.Enabled = cmdActive.Enabled
 
     End Sub
 
     Private Sub cmdActive_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdActive.Click
+        If Not IsNumeric(tbxAOVal.Text) Then
+            MsgBox("Please Input a Number!!!")
+            Exit Sub
+        End If
         wBoardNo = Val(cbxBoardNo.SelectedIndex)
         ' Initialize Argunment
         wRtn = UniDAQ.Ixud_ConfigAO(wBoardNo, cbxAOCh.SelectedIndex, cbxAOCfg.SelectedIndex + 16)
@@ -55,6 +61,12 @@ Public Class frm_AO
             MsgBox("Driver Initial Error!!Error Code:" & Str(wRtn))
             End
         End If
+        ' With no board there is nothing to output to.
+        If wTotalBoards = 0 Then
+            cmdActive.Enabled = False
+            OutputHex.Enabled = False
+            Exit Sub
+        End If
         For iCount = 0 To wTotalBoards - 1
 
             wRtn = UniDAQ.Ixud_GetCardInfo(iCount, sDevInfo(iCount), sCardInfo(iCount), sModelName)
@@ -70,6 +82,10 @@ Public Class frm_AO
     Private Sub OutputHex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputHex.Click
         ' The "&h" prefix makes CLng read the text as hexadecimal, so "FFF" becomes 4095. The
         ' board is the one from the last board selection.
+        If Not IsNumeric("&h" & tbxAOValH.Text) Then
+            MsgBox("Please Input a Hex Number!!!")
+            Exit Sub
+        End If
         wRtn = UniDAQ.Ixud_WriteAOCurrentH(wBoardNo, cbxAOCh.SelectedIndex, CLng("&h" & tbxAOValH.Text))
     End Sub
 End Class
