@@ -8,6 +8,10 @@ Public Class AIPacerContCallTests
             Assert.Equal("5", Ctl(Of TextBox)(f, "tbxYup").Text)
             Assert.Equal("-5", Ctl(Of TextBox)(f, "tbxYdown").Text)
         End Using
+        Using f As AIPacerContCall.Form1 = OpenWithNoBoard(Of AIPacerContCall.Form1)()
+            Assert.Equal(0, Ctl(Of ComboBox)(f, "cbxSelBoard").Items.Count)
+            Assert.False(Ctl(Of Button)(f, "btnActive").Enabled)
+        End Using
     End Sub
 
     <Fact>
@@ -35,6 +39,35 @@ Public Class AIPacerContCallTests
             Threading.Thread.Sleep(400)
             Assert.Equal(count, Field(Of UInteger)(f, "dwApcCount"))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub Active_OnABoardWithoutAI_SaysAIConfigErrorAndStartsNothing()
+        Using f As AIPacerContCall.Form1 = Open(Of AIPacerContCall.Form1)()
+            Ctl(Of ComboBox)(f, "cbxSelBoard").SelectedIndex = 1
+            Assert.Equal({"AI Config Error!!Error Code:1"}, Messages(Sub() Click(f, "btnActive")))
+            Assert.Equal("&ACTIVE", Ctl(Of Button)(f, "btnActive").Text)
+            Assert.True(Ctl(Of Button)(f, "btnExit").Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Active_WithABufferTooSmallForABlock_SaysSoAndStops()
+        Using f As AIPacerContCall.Form1 = Open(Of AIPacerContCall.Form1)()
+            Ctl(Of TextBox)(f, "tbxBufSizeK").Text = "1"
+            Assert.Equal({"Buffer have error!!!"}, Messages(Sub() Assert.True(ScanEnds(f))))
+            Assert.Equal("&ACTIVE", Ctl(Of Button)(f, "btnActive").Text)
+            Assert.True(Ctl(Of Button)(f, "btnExit").Enabled)
+            ' The callbacks of the next scan read again.
+            Assert.False(Field(Of Boolean)(f, "bProcessing"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheWindowDuringAScan_EndsTheScan()
+        Dim f As Form = Open(Of AIPacerContCall.Form1)()
+        Assert.True(ScanEnds(f, AddressOf f.Close))
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>

@@ -53,7 +53,9 @@ Public Class AIPacerScanTests
 
     <Fact>
     Public Sub ClosingTheWindowDuringAScan_EndsTheScan()
-        Assert.True(ScanEndsOnClose(Open(Of AIPacerScan.Form1)()))
+        Dim f As Form = Open(Of AIPacerScan.Form1)()
+        Assert.True(ScanEnds(f, AddressOf f.Close))
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>

@@ -56,7 +56,9 @@ Public Class AIPollingScanTests
 
     <Fact>
     Public Sub ClosingTheWindowDuringAScan_EndsTheScan()
-        Assert.True(ScanEndsOnClose(Open(Of AIPollingScan.Form1)()))
+        Dim f As Form = Open(Of AIPollingScan.Form1)()
+        Assert.True(ScanEnds(f, AddressOf f.Close))
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>

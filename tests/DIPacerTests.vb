@@ -48,7 +48,9 @@ Public Class DIPacerTests
 
     <Fact>
     Public Sub ClosingTheWindowDuringACapture_EndsIt()
-        Assert.True(ScanEndsOnClose(Open(Of DIPacer.Form1)()))
+        Dim f As Form = Open(Of DIPacer.Form1)()
+        Assert.True(ScanEnds(f, AddressOf f.Close))
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>

@@ -30,11 +30,11 @@ Module FormDriver
     End Sub
 
     ''' <summary>
-    ''' Clicks btnActive, and closes the window by its title bar at the first DoEvents of the scan
-    ''' that this starts. True if the scan then ended and the window is gone; a scan still running
-    ''' after 2 s is ended by force, so that the test fails rather than hangs.
+    ''' Clicks btnActive, after queueing an optional action for the first DoEvents of the scan
+    ''' that this starts. True if the scan then ended by itself; one still running after 2 s is
+    ''' ended by force, so that the test fails rather than hangs.
     ''' </summary>
-    Function ScanEndsOnClose(ByVal f As Form) As Boolean
+    Function ScanEnds(ByVal f As Form, Optional ByVal during As Action = Nothing) As Boolean
         Dim active As Button = Ctl(Of Button)(f, "btnActive")
         Dim leftRunning As Boolean = False
         Dim watchdog As New Timer With {.Interval = 2000}
@@ -44,10 +44,10 @@ Module FormDriver
                                       active.Text = "&ACTIVE"
                                   End Sub
         watchdog.Start()
-        f.BeginInvoke(New Action(AddressOf f.Close))
+        If during IsNot Nothing Then f.BeginInvoke(during)
         active.PerformClick()
         watchdog.Dispose()
-        Return Not leftRunning AndAlso f.IsDisposed
+        Return Not leftRunning
     End Function
 
     ''' <summary>Opens the form as Open does, with the board stand-in reporting no board.</summary>

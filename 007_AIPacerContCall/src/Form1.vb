@@ -41,6 +41,11 @@ Public Class Form1
             MsgBox("Driver Initial Error!!Error Code:" & Str(wRtn))
             End
         End If
+        ' With no board there is nothing to list or scan.
+        If wTotalBoards = 0 Then
+            btnActive.Enabled = False
+            Exit Sub
+        End If
 
         For i = 0 To wTotalBoards - 1
             '--- Get Card Informations --------------
@@ -89,9 +94,17 @@ Public Class Form1
     Private Sub btnExit_Click(ByVal sender As System.Object, _
                               ByVal e As System.EventArgs) _
                               Handles btnExit.Click
+        ' Form1_FormClosed releases the driver.
+        Me.Close()
+    End Sub
+
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, _
+                                 ByVal e As System.Windows.Forms.FormClosedEventArgs) _
+                                 Handles Me.FormClosed
+        ' Closing the window during a scan stops it as STOP does.
+        If btnActive.Text <> "&ACTIVE" Then btnActive_Click(sender, e)
         '--- Release UniDAQ Driver ------------------
         wRtn = UniDAQ.Ixud_DriverClose()
-        Me.Close()
     End Sub
 
     Public Sub btnActive_Click(ByVal sender As System.Object, _
@@ -111,13 +124,14 @@ Public Class Form1
             '--- Configuration For Analog Input ----
             wRtn = UniDAQ.Ixud_ConfigAI(wBoardNo, 2, CUInt(tbxBufSizeK.Text), cbxCardType.SelectedIndex, 0)
             ' The caption changes before any error check, so a recursive call on failure takes the
-            ' STOP branch and undoes the start.
+            ' STOP branch and undoes the start, and Exit Sub then ends this call.
             btnActive.Text = "&STOP"
             ' Keeps btnExit from closing the driver while a scan runs.
             btnExit.Enabled = False
             If wRtn > 0 Then
                 MsgBox("AI Config Error!!Error Code:" & wRtn.ToString)
                 btnActive_Click(sender, e)
+                Exit Sub
             End If
 
             '--- Set a Event to do some Job at a certain interval ----------------------
@@ -127,6 +141,7 @@ Public Class Form1
             If wRtn <> 0 Then
                 MsgBox("SetEventCallback Error" & wRtn.ToString)
                 btnActive_Click(sender, e)
+                Exit Sub
             End If
 
             '--- Initial AI Parameters -------------
@@ -153,7 +168,6 @@ Public Class Form1
             wRtn = UniDAQ.Ixud_StopAI(wBoardNo)
             If wRtn <> 0 Then
                 MsgBox("Stop AI Error!!Error Code:" & wRtn.ToString)
-                btnActive_Click(sender, e)
             End If
             'Remove Event Callback Function
             wRtn = UniDAQ.Ixud_RemoveEventCallback(wBoardNo, 1)
@@ -320,11 +334,12 @@ Public Class Form1
             If wRtn <> 0 Then
                 MsgBox("Get AI Buffer Error!!Error Code:" & wRtn.ToString)
             End If
-            ' Status 1 is the only state treated as normal. Any other value returns before
-            ' bProcessing is cleared, so later callbacks read nothing.
+            ' Status 1 is the only state treated as normal. Any other value stops the scan, on the
+            ' form's thread as a STOP click does, and leaves later callbacks free to read.
             If wBufStatus <> 1 Then                                                     'Buffer Status not Normal
                 MsgBox("Buffer have error!!!")
-                btnActive.Text = "&STOP"
+                btnActive.BeginInvoke(New MethodInvoker(Sub() If btnActive.Text <> "&ACTIVE" Then btnActive.PerformClick()))
+                bProcessing = False
                 Exit Sub
             End If
             ' The polling loop in btnActive_Click plots only when this count rises.

@@ -52,6 +52,8 @@ Public Module UniDAQ
         Public dwSamples As UInteger
         Public tmrScan As System.Threading.Timer
         Public MyCallBack As CallBackFun
+        Public dwAIBufferSize As UInteger
+        Public bOverflow As Boolean
         Public dwCallBackParam As UInteger
         Public fDISampleRate As Single
     End Class
@@ -107,6 +109,7 @@ Public Module UniDAQ
 
     Public Function Ixud_ConfigAI(ByVal wBoardNo As UShort, ByVal wBufferAllocSize As UShort, ByVal dwAIBufferSize As UInteger, ByVal wCardType As UShort, ByVal wDelaySettlingTime As UShort) As UShort
         If sBoards(wBoardNo).sCardInfo.wAIChannels = 0 Then Return ERR_NO_AI_CHANNEL
+        sBoards(wBoardNo).dwAIBufferSize = dwAIBufferSize
         Return 0
     End Function
 
@@ -121,6 +124,7 @@ Public Module UniDAQ
         b.fSampleRate = fSampleRate
         b.dwNextScan = 0
         b.dwSamples = 0
+        b.bOverflow = False
         If dwDataCount = 0 AndAlso b.MyCallBack IsNot Nothing Then
             Dim iPeriod As Integer = Math.Max(1, CInt(1000.0 * b.dwCallBackParam / (fSampleRate * wChannels)))
             b.tmrScan = New System.Threading.Timer(AddressOf ScanTick, b, iPeriod, iPeriod)
@@ -132,6 +136,8 @@ Public Module UniDAQ
         Dim b As Board = CType(state, Board)
         Dim MyCallBack As CallBackFun = b.MyCallBack
         b.dwSamples += b.dwCallBackParam
+        ' The driver's buffer holds dwAIBufferSize KB of 2-byte samples; more unread ones overflow it.
+        If (CLng(b.dwSamples) - CLng(b.dwNextScan) * b.wChannelList.Length) * 2 > CLng(b.dwAIBufferSize) * 1024 Then b.bOverflow = True
         If MyCallBack IsNot Nothing Then MyCallBack(b.dwCallBackParam)
     End Sub
 
@@ -169,9 +175,9 @@ Public Module UniDAQ
         Return 0
     End Function
 
-    ' Status 1 is normal; the count is the samples taken since the scan started.
+    ' Status 1 is normal, 2 an overflow; the count is the samples taken since the scan started.
     Public Function Ixud_GetBufferStatus(ByVal wBoardNo As UShort, ByRef wBufferStatus As UShort, ByRef dwDataCount As UInteger) As UShort
-        wBufferStatus = 1
+        wBufferStatus = If(sBoards(wBoardNo).bOverflow, 2US, 1US)
         dwDataCount = sBoards(wBoardNo).dwSamples
         Return 0
     End Function
