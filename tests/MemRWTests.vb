@@ -17,6 +17,10 @@ Public Class MemRWTests
             Assert.Equal(New Object() {" 0: MF-8AI2AO Multi-function", " 1: DIO-CT Digital I/O Counter"}, Ctl(Of ComboBox)(f, "cbxSelectBoard").Items.Cast(Of Object)().ToArray())
             Assert.Equal("08", Ctl(Of ComboBox)(f, "cbxSize").Text)
         End Using
+        Using f As MemRW.Form1 = OpenWithNoBoard(Of MemRW.Form1)()
+            Assert.Equal(0, Ctl(Of ComboBox)(f, "cbxSelectBoard").Items.Count)
+            Assert.Equal("08", Ctl(Of ComboBox)(f, "cbxSize").Text)
+        End Using
     End Sub
 
     <Fact>
@@ -34,6 +38,9 @@ Public Class MemRWTests
             Ctl(Of ComboBox)(f, "cbxSelectBoard").SelectedIndex = 0
             Ctl(Of TextBox)(f, "tbxWrite").Text = "1"
             Assert.Equal({"Error  3"}, Messages(Sub() Access(f, "btnWrite", "255", "16")))
+            Assert.Equal({"Please Input an Offset and a Hex Value!!!"}, Messages(Sub() Access(f, "btnWrite", "", "08")))
+            Ctl(Of TextBox)(f, "tbxWrite").Text = "G1"
+            Assert.Equal({"Please Input an Offset and a Hex Value!!!"}, Messages(Sub() Access(f, "btnWrite", "0", "08")))
         End Using
     End Sub
 

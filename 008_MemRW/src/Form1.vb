@@ -25,7 +25,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         wRtn = Ixud_DriverInit(wTotalBoards)
-        Dim wIndex As UShort
+        Dim wIndex As Integer
 
         ReDim sCardInfo(0 To wTotalBoards - 1)
         ReDim sDevInfo(0 To wTotalBoards - 1)
@@ -55,9 +55,13 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        ' The driver is closed before the form goes away.
-        wRtn = Ixud_DriverClose()
+        ' Form1_FormClosed closes the driver.
         Me.Close()
+    End Sub
+
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' However the window is closed, the driver is closed with it.
+        wRtn = Ixud_DriverClose()
     End Sub
 
     Private Sub btnWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite.Click
@@ -65,6 +69,8 @@ Public Class Form1
         ' wBoardNo is 0 until a board is picked, so the index is checked instead.
         If cbxSelectBoard.SelectedIndex = -1 Then
             MsgBox("Please Selected a Board!!!")
+        ElseIf Not IsNumeric(tbxOffset.Text) OrElse Not IsNumeric("&h" + tbxWrite.Text) Then
+            MsgBox("Please Input an Offset and a Hex Value!!!")
         Else
             ' The "&h" prefix makes the typed text read as hexadecimal, so "1F" writes 31.
             wRtn = Ixud_WriteMemory(wBoardNo, tbxOffset.Text, cbxSize.Text, "&h" + tbxWrite.Text)
@@ -81,15 +87,18 @@ Public Class Form1
         If cbxSelectBoard.SelectedIndex = -1 Then
             MsgBox("Please Selected a Board!!!")
             Return
+        ElseIf Not IsNumeric(tbxOffset.Text) Then
+            MsgBox("Please Input an Offset!!!")
+            Return
         Else
             wRtn = Ixud_ReadMemory(wBoardNo, tbxOffset.Text, cbxSize.Text, tmpStr)
             If wRtn <> 0 Then
                 MsgBox("Error " + Str(wRtn))
+                Return
             End If
         End If
 
-        ' Hex adds no leading zeros, so 10 shows as "0xA". This line also runs after a failed
-        ' read.
+        ' Hex adds no leading zeros, so 10 shows as "0xA".
         tbxRead.Text = "0x" + Hex(tmpStr)
     End Sub
 End Class
