@@ -7,6 +7,7 @@ Public Class Form1
     Friend sCardInfo() As UniDAQ.IXUD_CARD_INFO = New UniDAQ.IXUD_CARD_INFO(0 To 32) {}
     Friend sDevInfo() As UniDAQ.IXUD_DEVICE_INFO = New UniDAQ.IXUD_DEVICE_INFO(0 To 32) {}
     Dim wBoardNo As UInt16
+    Dim bCloseAfterScan As Boolean
     Public sModelName As String = New String(" ", 20)
 #Region "Demo Setting!!"
     Dim dwDataNum As UInt32 = 100
@@ -70,14 +71,20 @@ Public Class Form1
         Me.Text = cbxSelBoard.Text & " Analog Input Pacer Scan Demo"
     End Sub
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        ' Only reachable when idle, because Exit is disabled during a scan. Form1_FormClosed closes
+        ' Only reachable when idle, because Exit is disabled during a scan. Form1_FormClosing closes
         ' the driver.
         Me.Close()
     End Sub
-    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Closing the window during a scan stops it as STOP does; the driver is closed either way.
-        If btnActive.Text <> "&ACTIVE" Then btnActive_Click(sender, e)
-        UniDAQ.Ixud_DriverClose()
+    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Closing the window during a scan stops it as STOP does, and the window closes once the
+        ' loop has ended; otherwise the driver is closed with the window.
+        If btnActive.Text <> "&ACTIVE" Then
+            btnActive_Click(sender, e)
+            bCloseAfterScan = True
+            e.Cancel = True
+        Else
+            UniDAQ.Ixud_DriverClose()
+        End If
     End Sub
     Private Sub btnActive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActive.Click
         Dim g As Graphics
@@ -143,6 +150,7 @@ Public Class Form1
 
             End While
             g.Dispose()
+            If bCloseAfterScan Then Me.Close()
         Else
             btnActive.Text = "&ACTIVE"
             btnExit.Enabled = True

@@ -18,6 +18,7 @@ Public Class Form1
     Dim Clabel() As Label
     Dim cbxChannel() As ComboBox
     Dim before_select_board As UShort
+    Dim bCloseAfterScan As Boolean
 
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -76,14 +77,20 @@ Public Class Form1
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        ' Form1_FormClosed closes the driver.
+        ' Form1_FormClosing closes the driver.
         Me.Close()
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Closing the window during a scan stops it as STOP does; the driver is closed either way.
-        If btnActive.Text <> "&ACTIVE" Then Call btnActive_Click(sender, e)
-        UniDAQ.Ixud_DriverClose()
+    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Closing the window during a scan stops it as STOP does, and the window closes once the
+        ' loop has ended; otherwise the driver is closed with the window.
+        If btnActive.Text <> "&ACTIVE" Then
+            Call btnActive_Click(sender, e)
+            bCloseAfterScan = True
+            e.Cancel = True
+        Else
+            UniDAQ.Ixud_DriverClose()
+        End If
     End Sub
 
     Private Sub btnActive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActive.Click
@@ -122,6 +129,7 @@ Public Class Form1
                 Application.DoEvents()
             Loop
             g.Dispose()
+            If bCloseAfterScan Then Me.Close()
         Else
             btnActive.Text = "&ACTIVE"
             btnExit.Enabled = 1

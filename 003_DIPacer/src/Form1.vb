@@ -12,6 +12,7 @@ Public Class Form1
     Public sModelName As String = New [String](" "c, 20)
     Dim MAX_DATA_NUM As UInt32 = 512
     Dim dwDIBuf(MAX_DATA_NUM - 1) As UInt32
+    Dim bCloseAfterScan As Boolean
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -57,15 +58,21 @@ Public Class Form1
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
 
-        ' Form1_FormClosed closes the driver.
+        ' Form1_FormClosing closes the driver.
         Me.Close()
 
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Closing the window during a capture stops it as STOP does; the driver is closed either way.
-        If btnActive.Text <> "&ACTIVE" Then btnActive_Click(sender, e)
-        UniDAQ.Ixud_DriverClose()
+    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Closing the window during a capture stops it as STOP does, and the window closes once the
+        ' loop has ended; otherwise the driver is closed with the window.
+        If btnActive.Text <> "&ACTIVE" Then
+            btnActive_Click(sender, e)
+            bCloseAfterScan = True
+            e.Cancel = True
+        Else
+            UniDAQ.Ixud_DriverClose()
+        End If
     End Sub
 
     Private Sub btnActive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActive.Click
@@ -116,6 +123,7 @@ Public Class Form1
 
                 Next dwLoop
             End While
+            If bCloseAfterScan Then Me.Close()
         Else
             btnActive.Text = "&ACTIVE"
             btnExit.Enabled = True

@@ -8,6 +8,7 @@ Public Class Form1
     Private MyFuncAddr As UniDAQ.CallBackFun
     Private dwApcCount As UInteger
     Private bProcessing As Boolean
+    Private bCloseAfterScan As Boolean
     Private dwDataNum As UInteger = 1000
     Private wRtn As UShort
     Private wBoardNo As UShort
@@ -94,17 +95,23 @@ Public Class Form1
     Private Sub btnExit_Click(ByVal sender As System.Object, _
                               ByVal e As System.EventArgs) _
                               Handles btnExit.Click
-        ' Form1_FormClosed releases the driver.
+        ' Form1_FormClosing releases the driver.
         Me.Close()
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As System.Object, _
-                                 ByVal e As System.Windows.Forms.FormClosedEventArgs) _
-                                 Handles Me.FormClosed
-        ' Closing the window during a scan stops it as STOP does.
-        If btnActive.Text <> "&ACTIVE" Then btnActive_Click(sender, e)
-        '--- Release UniDAQ Driver ------------------
-        wRtn = UniDAQ.Ixud_DriverClose()
+    Private Sub Form1_FormClosing(ByVal sender As System.Object, _
+                                  ByVal e As System.Windows.Forms.FormClosingEventArgs) _
+                                  Handles Me.FormClosing
+        ' Closing the window during a scan stops it as STOP does, and the window closes once the
+        ' loop has ended.
+        If btnActive.Text <> "&ACTIVE" Then
+            btnActive_Click(sender, e)
+            bCloseAfterScan = True
+            e.Cancel = True
+        Else
+            '--- Release UniDAQ Driver ------------------
+            wRtn = UniDAQ.Ixud_DriverClose()
+        End If
     End Sub
 
     Public Sub btnActive_Click(ByVal sender As System.Object, _
@@ -189,6 +196,7 @@ Public Class Form1
         '--- If Application terminated ---------------------------
         '"&ACTIVE" button has been pressed - Stop AI
         gr.Dispose()
+        If bCloseAfterScan Then Me.Close()
     End Sub
 
     ''' <summary>
