@@ -122,7 +122,10 @@ Public Class Form1
                 wRtn = UniDAQ.Ixud_PollingAIScan(wBoardNo, wChannels, wChannelList, wConfigList, dwDataNum, fBuf)
                 If wRtn Then
                     MsgBox("Start AI Error!!Error Code:" & wRtn.ToString)
+                    ' This sets the caption to "&ACTIVE", so the loop ends without plotting a scan
+                    ' that failed.
                     Call btnActive_Click(sender, e)
+                    Continue Do
                 End If
                 lDataNo.Text = Str(dwDataNum)
                 Call PlotData(g)
