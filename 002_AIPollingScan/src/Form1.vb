@@ -9,8 +9,8 @@ Public Class Form1
     Private dwDataNum As Long = 300
     Private wChannels As UShort = 6
     ''' <summary>
-    ''' TextBox2_TextChanged keeps dwDataNum * wChannels within these 10000 values, for example 300 *
-    ''' 6 = 1800.
+    ''' tbxDataNum_TextChanged keeps dwDataNum * wChannels within these 10000 values, for example
+    ''' 300 * 6 = 1800.
     ''' </summary>
     Dim fBuf(9999) As Single
     Dim wChannelList(wChannels) As UShort
@@ -263,7 +263,7 @@ Public Class Form1
         tbxYdown.Text = Convert.ToString(tLowerLimit)
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbxDataNum.TextChanged
+    Private Sub tbxDataNum_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbxDataNum.TextChanged
         ' At least 2 scans, so that each curve is a line, and at most the 1666 that fBuf holds.
         dwDataNum = Math.Max(2, Math.Min(Val(tbxDataNum.Text), fBuf.Length \ wChannels))
     End Sub

@@ -44,7 +44,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
 
         ' Stops the last selected board, or board 0 if none was chosen.
         wRtn = UniDAQ.Ixud_DisableCounter(wBoardNo, 0)
@@ -52,7 +52,7 @@ Public Class Form1
         Me.Text = "PWM Disable"
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActive.Click
+    Private Sub btnActive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActive.Click
 
         Dim Ncount1, Ncount2 As Long
         Dim fOsc As Single

@@ -54,7 +54,7 @@ Public Class Form1
         wBoardNo = cbxSelectBoard.SelectedIndex
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         ' Form1_FormClosed closes the driver.
         Me.Close()
     End Sub
