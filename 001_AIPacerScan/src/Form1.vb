@@ -95,7 +95,7 @@ Public Class Form1
         If btnActive.Text = "&ACTIVE" Then
 
             'Configure AI card , Trigger Mode = Pacer scan
-            wRtn = UniDAQ.Ixud_ConfigAI(wBoardNo, 2, CInt(2048), cbxCardType.SelectedIndex, 0)
+            wRtn = UniDAQ.Ixud_ConfigAI(wBoardNo, 2, 2048, cbxCardType.SelectedIndex, 0)
             ' The text must change before the loop, because the loop runs until a click puts
             ' "&ACTIVE" back.
             btnActive.Text = "&STOP"

@@ -9,7 +9,7 @@ Public Class Form1
     Friend sDevInfo(32) As UniDAQ.IXUD_DEVICE_INFO
 
     Dim wBoardNo As UInt16
-    Public sModelName As String = New [String](" "c, 20)
+    Public sModelName As String = New String(" "c, 20)
     Dim MAX_DATA_NUM As UInt32 = 512
     Dim dwDIBuf(MAX_DATA_NUM - 1) As UInt32
     Dim bCloseAfterScan As Boolean
@@ -109,7 +109,7 @@ Public Class Form1
                 End If
 
                 ' 32 / 8 - 1 = 3, so the 32 samples read are shown as 4 lines of 8.
-                For dwLoop = 0 To CUShort(32 / dwItemsPerLine - 1)
+                For dwLoop = 0 To 32 / dwItemsPerLine - 1
                     'display data
                     With lstDIData.Items
 

@@ -77,7 +77,7 @@ Public Class Form1
         wCounter = 0
         wMode = 3
         ' Counts per period, rounded: 80000 / 1000 Hz = 80.
-        Ncount1 = CInt(CSng(fOsc / CSng(tbxFrequency.Text)))
+        Ncount1 = CInt(fOsc / CSng(tbxFrequency.Text))
         wRtn = UniDAQ.Ixud_SetCounter(wBoardNo, CUShort(wCounter), CUShort(wMode), CUInt(Ncount1))
         If wRtn <> 0 Then
             MsgBox("Set Counter Error!!Error Code:" & wRtn.ToString)

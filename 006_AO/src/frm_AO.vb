@@ -10,7 +10,7 @@ Public Class frm_AO
     Dim sCardInfo(32) As UniDAQ.IXUD_CARD_INFO
     Dim sDevInfo(32) As UniDAQ.IXUD_DEVICE_INFO
     Dim wBoardNo As UShort
-    Public sModelName As New String(CChar(" "), 20) ' allocate string space
+    Public sModelName As New String(" "c, 20) ' allocate string space
 
 
     Private Sub cbxBoardNo_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbxBoardNo.SelectedIndexChanged
@@ -39,7 +39,7 @@ Public Class frm_AO
             MsgBox("Please Input a Number!!!")
             Exit Sub
         End If
-        wBoardNo = Val(cbxBoardNo.SelectedIndex)
+        wBoardNo = cbxBoardNo.SelectedIndex
         ' Initialize Argunment
         wRtn = UniDAQ.Ixud_ConfigAO(wBoardNo, cbxAOCh.SelectedIndex, cbxAOCfg.SelectedIndex + 16)
         wRtn = UniDAQ.Ixud_WriteAOCurrent(wBoardNo, cbxAOCh.SelectedIndex, CSng(tbxAOVal.Text))
