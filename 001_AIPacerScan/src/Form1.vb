@@ -164,7 +164,6 @@ Public Class Form1
         Dim i As UInt16
         Dim sDspBuf As PointF()
         Dim sDataBuf((dwDataNum * wChannels) - 1) As PointF
-        Dim sDspAxis(1) As PointF
         '===============================================================
         'Get the demo's data set
         For i = sDataBuf.GetLowerBound(0) To sDataBuf.GetUpperBound(0)

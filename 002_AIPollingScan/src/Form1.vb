@@ -147,7 +147,6 @@ Public Class Form1
         Dim LinePen5 As New Pen(Color.Fuchsia)
         Dim LinePen6 As New Pen(Color.ForestGreen)
         Dim Pointxy(dwDataNum * wChannels - 1) As PointF
-        Dim LinePoints(1) As PointF
         Dim yScalingFactor, xScalingFactor As Single
         Dim i, j As UShort
         Dim tPointxy() As PointF

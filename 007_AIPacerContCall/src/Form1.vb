@@ -279,7 +279,6 @@ Public Class Form1
         Dim Pen2 As New Pen(Color.Black)
         Dim Pen3 As New Pen(Color.Blue)
         Dim Pendata(dwDataNum * wChannels - 1) As PointF
-        Dim Pendis(1) As PointF
         ' (2999 / 3) - 1 = 998.67, which VB rounds to an upper bound of 999: 1000 points, one per
         ' scan.
         Dim Pendis1(((Pendata.GetUpperBound(0) / wChannels) - 1)) As PointF
