@@ -52,17 +52,17 @@ Public Class Form1
         Dim i As UShort   'for loop
         Dim j As Integer
 
-        For j = 1 To 6
+        For j = 1 To wChannels
             cbxChannel(j).Items.Clear()
         Next
         wBoardNo = cbxSelBoard.SelectedIndex
         If sCardInfo(wBoardNo).wAIChannels > 0 Then
             For i = 0 To sCardInfo(wBoardNo).wAIChannels - 1
-                For j = 1 To 6
+                For j = 1 To wChannels
                     cbxChannel(j).Items.Add("Channel " & (i).ToString)
                 Next
             Next i
-            For j = 1 To 6
+            For j = 1 To wChannels
                 ' Channel j is preset to index j - 1, starting again from 0 on a board with fewer
                 ' than six channels.
                 cbxChannel(j).SelectedIndex = (j - 1) Mod sCardInfo(wBoardNo).wAIChannels
@@ -71,7 +71,7 @@ Public Class Form1
             ' Raises its handler, which sets the Y limits to ±10.
             cbxConfig.SelectedIndex = 0
             ' Raises its handler, which shows all six channel selectors.
-            tbxScanNum.SelectedIndex = 6
+            tbxScanNum.SelectedIndex = wChannels
         End If
         Me.Text = cbxSelBoard.Text + " Analog Input Polling Scan Demo"
     End Sub
@@ -112,7 +112,7 @@ Public Class Form1
             ' The scan runs on the UI thread. DoEvents lets a STOP click re-enter this handler and
             ' reset the caption, which ends the loop.
             Do While (Not btnActive.Text = "&ACTIVE")
-                For i = 1 To 6
+                For i = 1 To wChannels
                     ' Channel items were added in order from 0, so the selected index is the
                     ' channel number.
                     wChannelList(i - 1) = cbxChannel(i).SelectedIndex
@@ -167,7 +167,7 @@ Public Class Form1
 
         ' Clears earlier curves, because drawing on CreateGraphics output is not repainted.
         pbxDisplay.Refresh()
-        For j = 0 To 5
+        For j = 0 To wChannels - 1
             ' Item n of tbxScanNum is the text "n", so only the first n of the six scanned
             ' channels are drawn.
             If tbxScanNum.SelectedIndex <= j Then Exit For
@@ -270,7 +270,7 @@ Public Class Form1
     Private Sub tbxScanNum_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbxScanNum.SelectedIndexChanged
         Dim i As Integer
 
-        For i = 1 To 6
+        For i = 1 To wChannels
             If i <= tbxScanNum.SelectedIndex Then
                 Clabel(i).Visible = True
                 cbxChannel(i).Visible = True
