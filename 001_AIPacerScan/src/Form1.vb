@@ -34,14 +34,14 @@ Public Class Form1
 
         ' Boards are added in order, so a list position equals its board number, which the
         ' selection handler relies on.
-        For Ch As UInt16 = 0 To wTotalBoards - 1
-            wRtn = UniDAQ.Ixud_GetCardInfo(Ch, sDevInfo(Ch), sCardInfo(Ch), sModelName)
+        For i As UInt16 = 0 To wTotalBoards - 1
+            wRtn = UniDAQ.Ixud_GetCardInfo(i, sDevInfo(i), sCardInfo(i), sModelName)
             If wRtn <> 0 Then
                 MsgBox("Get Card Information Err")
             End If
 
-            cbxSelBoard.Items.Add(Str(Ch) & " " & sModelName)
-        Next Ch
+            cbxSelBoard.Items.Add(Str(i) & " " & sModelName)
+        Next i
         ' Setting the index raises SelectedIndexChanged, which fills the channel lists for board
         ' 0.
         cbxSelBoard.SelectedIndex = 0

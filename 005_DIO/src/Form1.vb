@@ -70,7 +70,7 @@ Public Class Form1
     End Sub
 
     Private Sub SignalOutput(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim junk As UInt32              '' Out put bit result
+        Dim out_dat As UInt32           '' Out put bit result
         Dim twbitn As Int16
         Dim i As UShort
         ' Remove(0, 5) strips the "pbOut" prefix and leaves the bit number 1 to 32. This handler
@@ -86,13 +86,13 @@ Public Class Form1
         End If
 
         ''Calculate the output bit result
-        junk = 0
+        out_dat = 0
         ' Flag i becomes bit i of the output word. For example, lighting pbOut1 and pbOut3 gives 1
         ' + 4 = 5.
         For i = 0 To sCardInfo(cbxSelectBoard.SelectedIndex).wDIOPortWidth - 1
 
             If mpbof(i) Then
-                junk = junk Or Math.Pow(2, i)
+                out_dat = out_dat Or Math.Pow(2, i)
             End If
 
         Next i
@@ -101,7 +101,7 @@ Public Class Form1
         If (cbxOutput.SelectedIndex >= 0) Then
             ' With no output port selected, the image and flag still toggle, but nothing is
             ' written.
-            Ixud_WriteDO(cbxSelectBoard.SelectedIndex, cbxOutput.SelectedIndex, junk)
+            Ixud_WriteDO(cbxSelectBoard.SelectedIndex, cbxOutput.SelectedIndex, out_dat)
         End If
 
         Exit Sub

@@ -82,7 +82,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
-        Dim tmpStr As UInteger
+        Dim dwValue As UInteger
 
         If cbxSelectBoard.SelectedIndex = -1 Then
             MsgBox("Please Selected a Board!!!")
@@ -91,7 +91,7 @@ Public Class Form1
             MsgBox("Please Input an Offset!!!")
             Return
         Else
-            wRtn = Ixud_ReadMemory(wBoardNo, tbxOffset.Text, cbxSize.Text, tmpStr)
+            wRtn = Ixud_ReadMemory(wBoardNo, tbxOffset.Text, cbxSize.Text, dwValue)
             If wRtn <> 0 Then
                 MsgBox("Error " + Str(wRtn))
                 Return
@@ -99,6 +99,6 @@ Public Class Form1
         End If
 
         ' Hex adds no leading zeros, so 10 shows as "0xA".
-        tbxRead.Text = "0x" + Hex(tmpStr)
+        tbxRead.Text = "0x" + Hex(dwValue)
     End Sub
 End Class
