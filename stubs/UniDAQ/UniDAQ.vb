@@ -38,13 +38,6 @@ Public Module UniDAQ
         Public sCardInfo As IXUD_CARD_INFO
         Public bMemory() As Byte
         Public dwDOValue As New Dictionary(Of UShort, UInteger)
-        Public dwDIOModes As UInteger
-        Public wCounterMode As New Dictionary(Of UShort, UShort)
-        Public dwCounterValue As New Dictionary(Of UShort, UInteger)
-        Public bCounterRunning As New Dictionary(Of UShort, Boolean)
-        Public wAOConfig As New Dictionary(Of UShort, UShort)
-        Public fAOCurrent As New Dictionary(Of UShort, Single)
-        Public dwAOCurrentH As New Dictionary(Of UShort, UInteger)
         ' The running AI scan: its channels, rate, the next scan to read and the samples taken.
         Public wChannelList() As UShort
         Public fSampleRate As Single
@@ -219,23 +212,17 @@ Public Module UniDAQ
     End Function
 
     Public Function Ixud_SetDIOModes32(ByVal wBoardNo As UShort, ByVal dwDioModeMask As UInteger) As UShort
-        sBoards(wBoardNo).dwDIOModes = dwDioModeMask
         Return 0
     End Function
 
     '--- Counters -----------------------------------------------------------
 
     Public Function Ixud_SetCounter(ByVal wBoardNo As UShort, ByVal wCounterNo As UShort, ByVal wCounterMode As UShort, ByVal dwCounterValue As UInteger) As UShort
-        Dim b As Board = sBoards(wBoardNo)
-        b.wCounterMode(wCounterNo) = wCounterMode
-        b.dwCounterValue(wCounterNo) = dwCounterValue
-        b.bCounterRunning(wCounterNo) = True
         Console.WriteLine("Board {0} counter {1} mode {2} count {3}", wBoardNo, wCounterNo, wCounterMode, dwCounterValue)
         Return 0
     End Function
 
     Public Function Ixud_DisableCounter(ByVal wBoardNo As UShort, ByVal wCounterNo As UShort) As UShort
-        sBoards(wBoardNo).bCounterRunning(wCounterNo) = False
         Console.WriteLine("Board {0} counter {1} disabled", wBoardNo, wCounterNo)
         Return 0
     End Function
@@ -244,18 +231,15 @@ Public Module UniDAQ
 
     ' Range code 16 is 0 to 20 mA, 17 is 4 to 20 mA.
     Public Function Ixud_ConfigAO(ByVal wBoardNo As UShort, ByVal wChannel As UShort, ByVal wCfgCode As UShort) As UShort
-        sBoards(wBoardNo).wAOConfig(wChannel) = wCfgCode
         Return 0
     End Function
 
     Public Function Ixud_WriteAOCurrent(ByVal wBoardNo As UShort, ByVal wChannel As UShort, ByVal fValue As Single) As UShort
-        sBoards(wBoardNo).fAOCurrent(wChannel) = fValue
         Console.WriteLine("Board {0} AO channel {1} = {2} mA", wBoardNo, wChannel, fValue)
         Return 0
     End Function
 
     Public Function Ixud_WriteAOCurrentH(ByVal wBoardNo As UShort, ByVal wChannel As UShort, ByVal dwValue As UInteger) As UShort
-        sBoards(wBoardNo).dwAOCurrentH(wChannel) = dwValue
         Console.WriteLine("Board {0} AO channel {1} = code 0x{2:X}", wBoardNo, wChannel, dwValue)
         Return 0
     End Function
